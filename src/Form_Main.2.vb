@@ -84,8 +84,7 @@ Partial Public Class form_Main
         ' Cancelling leaves every control disabled and File_Open unchanged.
         If Over_Arm.ShowDialog() = DialogResult.Cancel Then Return
         Try
-            ' Set before drop_CO.SelectedIndex is reset below, so the change handlers will load
-            ' data instead of returning early.
+            ' Set first, so the change handlers load data from now on instead of returning early.
             File_Open = 1
             drop_CO.Enabled = True
             list_When.Enabled = True
@@ -141,7 +140,9 @@ Partial Public Class form_Main
             menu_Arm.Enabled = False
             menu_Edit.Enabled = False
             menu_Region.Enabled = False
-            drop_CO.SelectedIndex = 0
+            ' drop_CO is still at index 0, so setting it again raises no change event: the
+            ' selected CO's data is loaded here instead.
+            Load_CO_Data()
         Catch ex As Exception
             ' Closes VB file number 1 before the error message, then the application exits.
             FileClose(1)
