@@ -5,8 +5,7 @@ Public Class DataTests
         Dim arm As Byte() = NewArm9()
         SetPointer(arm, 333, ArmBase + &H2000)
         SetRow(arm, &H2000, Values())
-        Dim main As form_Main = Nothing
-        Opened(arm, main)
+        Dim main As form_Main = Opened(arm)
 
         main.list_When.SelectedIndex = 1
         Assert.Equal("2000", main.box_Offset.Text)
@@ -41,8 +40,7 @@ Public Class DataTests
         SetPointer(arm, 205, 36361568 + &H400)
         Dim overlay(&H1000) As Byte
         SetRow(overlay, &H400, Values())
-        Dim main As form_Main = Nothing
-        Opened(arm, main)
+        Dim main As form_Main = Opened(arm)
 
         OpenWith(main.menu_Overlay, WriteTemp("overlay_0000.bin", overlay))
         Assert.Equal(1, main.list_Convert.SelectedIndex)
@@ -59,8 +57,8 @@ Public Class DataTests
         SetPointer(arm, 205, ArmBase + &H2000)
         SetRow(arm, &H2000, Values())
         SetPointer(arm, 333, ArmBase + 1600000)
-        Dim main As form_Main = Nothing
-        Dim path As String = Opened(arm, main)
+        Dim path As String = Nothing
+        Dim main As form_Main = Opened(arm, path)
 
         main.list_When.SelectedIndex = 1
         Assert.All(Shown(main), Sub(v) Assert.Equal(0, v))
@@ -75,8 +73,8 @@ Public Class DataTests
     <Fact>
     Sub SaveWritesThePointerAndTheEditedRow()
         Dim arm As Byte() = NewArm9()
-        Dim main As form_Main = Nothing
-        Dim path As String = Opened(arm, main)
+        Dim path As String = Nothing
+        Dim main As form_Main = Opened(arm, path)
         main.list_When.SelectedIndex = 2
 
         Dim edited As NumericUpDown() = Boxes(main)
@@ -97,8 +95,8 @@ Public Class DataTests
     Sub OnlySaveOffsetWritesThePointerAndReloads()
         Dim arm As Byte() = NewArm9()
         SetRow(arm, &H5000, Values())
-        Dim main As form_Main = Nothing
-        Dim path As String = Opened(arm, main)
+        Dim path As String = Nothing
+        Dim main As form_Main = Opened(arm, path)
         main.number_Plain.Value = 9
 
         main.tick_Only.Checked = True

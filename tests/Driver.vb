@@ -123,11 +123,11 @@ Module Driver
         Return path
     End Function
 
-    ''' <summary>A new form that has opened arm as arm9.bin; returns the file's path.</summary>
-    Function Opened(arm As Byte(), ByRef main As form_Main) As String
-        main = NewMainForm()
-        Dim path As String = WriteTemp("arm9.bin", arm)
+    ''' <summary>A new form that has opened arm as arm9.bin, written to path.</summary>
+    Function Opened(arm As Byte(), Optional ByRef path As String = Nothing) As form_Main
+        Dim main As form_Main = NewMainForm()
+        path = WriteTemp("arm9.bin", arm)
         OpenWith(main.menu_Arm, path)
-        Return path
+        Return main
     End Function
 End Module

@@ -38,8 +38,7 @@ Public Class StartTests
         Dim arm As Byte() = NewArm9()
         SetPointer(arm, 205, ArmBase + &H1230)
         SetRow(arm, &H1230, Values())
-        Dim main As form_Main = Nothing
-        Opened(arm, main)
+        Dim main As form_Main = Opened(arm)
 
         Assert.Equal("Nell's Data", main.frame_Terrain.Text)
         Assert.Equal("1230", main.box_Offset.Text)
