@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports AWDS___CO_Terrain_Offense_Editor.My
-
 ''' <summary>
 ''' Drives form_Main's default instance as a user would, and writes the arm9.bin and overlay files
 ''' the tests open. Every call runs on the test thread, which owns the default instance.

@@ -15,8 +15,8 @@ Public Class RuleTests
     <Fact>
     Sub OffsetBoxTakesOnlyHexDigits()
         Dim main As form_Main = NewMainForm()
-        Dim press As Reflection.MethodInfo = GetType(Control).GetMethod("OnKeyPress",
-            Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim press As MethodInfo = GetType(Control).GetMethod("OnKeyPress",
+            BindingFlags.NonPublic Or BindingFlags.Instance)
         For Each key As Char In "g Z-"
             Dim typed As New KeyPressEventArgs(key)
             press.Invoke(main.box_Offset, {typed})

@@ -1,5 +1,3 @@
-Imports AWDS___CO_Terrain_Offense_Editor.My
-
 Public Class StartTests
 
     <Fact>
