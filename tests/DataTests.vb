@@ -92,6 +92,43 @@ Public Class DataTests
     End Sub
 
     <Fact>
+    Sub MovementSaveWritesThePointerAndTheUnitRowIntoTheOverlay()
+        Const OverlayBase As Integer = 36361568
+        Dim arm As Byte() = NewArm9()
+        For slot As Integer = 205 To 497 Step 4
+            SetPointer(arm, slot, OverlayBase + Decoy)
+        Next
+        ' Pathfinder (skill 3) with CO Super / Tag (power 3): 229 + 4 x 2 + 128 x 2 = 493.
+        SetPointer(arm, 493, OverlayBase + &H400)
+        Dim overlay(&H1000) As Byte
+        ' Tires is unit 4: its row is 96 bytes on.
+        SetRow(overlay, &H400 + 96, Values())
+        Dim main As form_Main = NewMainForm()
+        main.menu_Movement.PerformClick()
+        Dim armPath As String = WriteTemp("arm9.bin", arm)
+        OpenWith(main.menu_Arm, armPath)
+        Dim overlayPath As String = WriteTemp("overlay_0000.bin", overlay)
+        OpenWith(main.menu_Overlay, overlayPath)
+
+        main.drop_Skills.SelectedIndex = 2
+        main.list_When.SelectedIndex = 2
+        main.list_Units.SelectedIndex = 3
+        Assert.Equal(Values(), Shown(main))
+        main.number_City.Value = 100
+        main.box_Offset.Text = "800"
+        Assert.Equal("Data Saved: The selected data has been saved!",
+                     MessageShownBy(AddressOf main.button_Save.PerformClick))
+
+        SetPointer(arm, 493, OverlayBase + &H800)
+        Assert.Equal(arm, IO.File.ReadAllBytes(armPath))
+        Dim saved As Integer() = Values()
+        saved(6) = 100
+        Assert.Equal(saved, Shown(main))
+        SetRow(overlay, &H800 + 96, saved)
+        Assert.Equal(overlay, IO.File.ReadAllBytes(overlayPath))
+    End Sub
+
+    <Fact>
     Sub OnlySaveOffsetWritesThePointerAndReloads()
         Dim arm As Byte() = NewArm9()
         SetRow(arm, &H5000, Values())
