@@ -36,8 +36,7 @@ Public Class DataTests
     <Fact>
     Sub OverlayLoadsFromTheOverlayFileUntilArm9IsChosenAgain()
         Dim arm As Byte() = NewArm9()
-        ' The US overlay is based at 36361568.
-        SetPointer(arm, 205, 36361568 + &H400)
+        SetPointer(arm, 205, OverlayBase + &H400)
         Dim overlay(&H1000) As Byte
         SetRow(overlay, &H400, Values())
         Dim main As form_Main = Opened(arm)
@@ -48,7 +47,7 @@ Public Class DataTests
         Assert.Equal(Values(), Shown(main))
 
         main.list_Convert.SelectedIndex = 0
-        Assert.Equal(Hex(36361568 + &H400 - ArmBase), main.box_Offset.Text)
+        Assert.Equal(Hex(OverlayBase + &H400 - ArmBase), main.box_Offset.Text)
     End Sub
 
     <Fact>
@@ -93,11 +92,7 @@ Public Class DataTests
 
     <Fact>
     Sub MovementSaveWritesThePointerAndTheUnitRowIntoTheOverlay()
-        Const OverlayBase As Integer = 36361568
-        Dim arm As Byte() = NewArm9()
-        For slot As Integer = 205 To 497 Step 4
-            SetPointer(arm, slot, OverlayBase + Decoy)
-        Next
+        Dim arm As Byte() = NewArm9(OverlayBase)
         ' Pathfinder (skill 3) with CO Super / Tag (power 3): 229 + 4 x 2 + 128 x 2 = 493.
         SetPointer(arm, 493, OverlayBase + &H400)
         Dim overlay(&H1000) As Byte

@@ -7,6 +7,8 @@ Module Driver
     ''' <summary>Nell's entry in the US table of list_CO.Load_CO_Offsets.</summary>
     Public Const Nell As Integer = 1390636
     Public Const ArmBase As Integer = &H2000000
+    ''' <summary>The US overlay file is loaded at this address.</summary>
+    Public Const OverlayBase As Integer = 36361568
     ''' <summary>Every pointer slot of Nell's entry leads here first: a row of zeros.</summary>
     Public Const Decoy As Integer = &H100
 
@@ -69,12 +71,13 @@ Module Driver
     End Function
 
     ''' <summary>
-    ''' An arm9.bin of US size in which every pointer slot of Nell's entry leads to Decoy.
+    ''' An arm9.bin of US size in which every pointer slot of Nell's entry leads to Decoy in
+    ''' the file loaded at base: arm9.bin unless an overlay's base is given.
     ''' </summary>
-    Function NewArm9() As Byte()
+    Function NewArm9(Optional base As Integer = ArmBase) As Byte()
         Dim arm(1449999) As Byte
         For slot As Integer = 205 To 497 Step 4
-            SetPointer(arm, slot, ArmBase + Decoy)
+            SetPointer(arm, slot, base + Decoy)
         Next
         Return arm
     End Function
