@@ -82,9 +82,9 @@ Partial Public Class form_Main
         Else
             Select Case CType(list_Convert.SelectedItem, ItemData.ValueDescriptionPair).Value
                 Case 1 'ARM
-                    ' This compares the typed offset, not the unit-adjusted Offset_Data, against
-                    ' Arm_Size.
-                    If Convert.ToInt32(box_Offset.Text, 16) > Arm_Size Then
+                    ' The whole row, unit shift included, must lie within the file: it may not
+                    ' start before it, and its last byte may not lie beyond Arm_Size.
+                    If Offset_Data < 0 OrElse Offset_Data + 31 > Arm_Size Then
                         MessageBox.Show(Only_Message, Save_Title, MessageBoxButtons.OK, MessageBoxIcon.Information) : Exit Sub
                     Else
                         FileOpen(1, Over_Arm.FileName, OpenMode.Binary, OpenAccess.Write)
@@ -131,7 +131,7 @@ Partial Public Class form_Main
                 Case 2 'Overlay
                     ' Same layout as the ARM branch, but it writes into the Over_Overlay file and
                     ' is bounded by Overlay_Size.
-                    If Convert.ToInt32(box_Offset.Text, 16) > Overlay_Size Then
+                    If Offset_Data < 0 OrElse Offset_Data + 31 > Overlay_Size Then
                         MessageBox.Show(Only_Message, Save_Title, MessageBoxButtons.OK, MessageBoxIcon.Information) : Exit Sub
                     Else
                         FileOpen(1, Over_Overlay.FileName, OpenMode.Binary, OpenAccess.Write)

@@ -6,8 +6,8 @@ Partial Public Class form_Main
 
     ''' <summary>
     ''' Reads the selected CO's pointer, turns it into a file offset, then reads one 32-byte row and
-    ''' shows each byte as a signed value. Exits early with every field zeroed when the offset is
-    ''' past the file size.
+    ''' shows each byte as a signed value. Exits early with every field zeroed when the row does not
+    ''' lie wholly within the file.
     ''' </summary>
     Private Sub Load_CO_Data()
 
@@ -152,8 +152,7 @@ Partial Public Class form_Main
 
                 ' Subtracts 33554432 (&H2000000) from the pointer to get an offset into Over_Arm.
                 Offset_Data = Offset_RAM - 33554432
-                ' box_Offset shows the offset before the unit row is added below, and the size
-                ' checks parse this text.
+                ' box_Offset shows the offset before the unit row is added below.
                 box_Offset.Text = Hex(Offset_Data)
 
             Case 2
@@ -214,9 +213,10 @@ Partial Public Class form_Main
 
             Case 1
 
-                ' Parses the hex text written above. An offset beyond Arm_Size zeroes every field
-                ' and returns without reading, but Save stays enabled.
-                If Convert.ToInt32(box_Offset.Text, 16) > Arm_Size Then
+                ' A row, unit shift included, that starts before the file or whose last byte lies
+                ' beyond Arm_Size zeroes every field and returns without reading, but Save stays
+                ' enabled.
+                If Offset_Data < 0 OrElse Offset_Data + 31 > Arm_Size Then
 
 
 #Region "Clear Data"
@@ -352,7 +352,7 @@ Partial Public Class form_Main
 
                 ' Case 2 checks against Overlay_Size and reads Over_Overlay, using the same row
                 ' layout as case 1.
-                If Convert.ToInt32(box_Offset.Text, 16) > Overlay_Size Then
+                If Offset_Data < 0 OrElse Offset_Data + 31 > Overlay_Size Then
 
 
 #Region "Clear Data"
