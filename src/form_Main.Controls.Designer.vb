@@ -66,4 +66,57 @@ Partial Class form_Main
     Friend WithEvents picture_Airport As System.Windows.Forms.PictureBox
     Friend WithEvents text_Airport As System.Windows.Forms.Label
     Friend WithEvents number_Airport As System.Windows.Forms.NumericUpDown
+    Friend WithEvents picture_Base As PictureBox
+    Friend WithEvents text_Base As Label
+    Friend WithEvents number_Base As NumericUpDown
+    Friend WithEvents picture_City As PictureBox
+    Friend WithEvents text_City As Label
+    Friend WithEvents number_City As NumericUpDown
+    Friend WithEvents picture_HQ As PictureBox
+    Friend WithEvents text_HQ As Label
+    Friend WithEvents number_HQ As NumericUpDown
+    Friend WithEvents tab_Page2 As TabPage
+    Friend WithEvents button_Save As Button
+    Friend WithEvents text_CO As Label
+    Friend WithEvents drop_CO As ComboBox
+    Friend WithEvents list_When As ListBox
+    Friend WithEvents menu_Arm As ToolStripMenuItem
+    Friend WithEvents Over_Arm As OpenFileDialog
+    Friend WithEvents text_Unused6 As Label
+    Friend WithEvents text_Unused5 As Label
+    Friend WithEvents text_Unused4 As Label
+    Friend WithEvents text_Unused3 As Label
+    Friend WithEvents text_Unused2 As Label
+    Friend WithEvents text_Unused1 As Label
+    Friend WithEvents number_Unused2 As NumericUpDown
+    Friend WithEvents number_Unused3 As NumericUpDown
+    Friend WithEvents number_Unused4 As NumericUpDown
+    Friend WithEvents number_Unused5 As NumericUpDown
+    Friend WithEvents number_Unused6 As NumericUpDown
+    Friend WithEvents number_Unused1 As NumericUpDown
+    Friend WithEvents text_Unused12 As Label
+    Friend WithEvents text_Unused11 As Label
+    Friend WithEvents text_Unused10 As Label
+    Friend WithEvents text_Unused9 As Label
+    Friend WithEvents text_Unused8 As Label
+    Friend WithEvents text_Unused7 As Label
+    Friend WithEvents number_Unused8 As NumericUpDown
+    Friend WithEvents number_Unused9 As NumericUpDown
+    Friend WithEvents number_Unused10 As NumericUpDown
+    Friend WithEvents number_Unused11 As NumericUpDown
+    Friend WithEvents number_Unused12 As NumericUpDown
+    Friend WithEvents number_Unused7 As NumericUpDown
+    Friend WithEvents menu_Region As ToolStripMenuItem
+    Friend WithEvents menu_US As ToolStripMenuItem
+    Friend WithEvents menu_EU As ToolStripMenuItem
+    Friend WithEvents menu_JP As ToolStripMenuItem
+    Friend WithEvents menu_Edit As ToolStripMenuItem
+    Friend WithEvents menu_Power As ToolStripMenuItem
+    Friend WithEvents menu_Movement As ToolStripMenuItem
+    Friend WithEvents frame_Unit As CustomGroupBox
+    Friend WithEvents list_Units As ListBox
+    Friend WithEvents drop_Skills As ComboBox
+    Friend WithEvents text_Units As Label
+    Friend WithEvents text_Skills As Label
+    Friend WithEvents tick_Only As CheckBox
 End Class
