@@ -2,7 +2,7 @@ Partial Class form_Main
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents Pic_Terrain As System.Windows.Forms.ImageList
-    Friend WithEvents Over_Overlay As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Open_Overlay As System.Windows.Forms.OpenFileDialog
     Friend WithEvents frame_Terrain As AWDS___CO_Terrain_Offense_Editor.CustomGroupBox
     Friend WithEvents menu_File As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menu_Overlay As System.Windows.Forms.ToolStripMenuItem
@@ -81,7 +81,7 @@ Partial Class form_Main
     Friend WithEvents drop_CO As ComboBox
     Friend WithEvents list_When As ListBox
     Friend WithEvents menu_Arm As ToolStripMenuItem
-    Friend WithEvents Over_Arm As OpenFileDialog
+    Friend WithEvents Open_Arm As OpenFileDialog
     Friend WithEvents text_Unused6 As Label
     Friend WithEvents text_Unused5 As Label
     Friend WithEvents text_Unused4 As Label

@@ -9,7 +9,7 @@ Partial Class form_Main
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(form_Main))
         Me.Pic_Terrain = New System.Windows.Forms.ImageList(Me.components)
-        Me.Over_Overlay = New System.Windows.Forms.OpenFileDialog()
+        Me.Open_Overlay = New System.Windows.Forms.OpenFileDialog()
         Me.menu_File = New System.Windows.Forms.ToolStripMenuItem()
         Me.menu_Arm = New System.Windows.Forms.ToolStripMenuItem()
         Me.menu_Overlay = New System.Windows.Forms.ToolStripMenuItem()
@@ -23,7 +23,7 @@ Partial Class form_Main
         Me.menu_EU = New System.Windows.Forms.ToolStripMenuItem()
         Me.menu_JP = New System.Windows.Forms.ToolStripMenuItem()
         Me.button_Save = New System.Windows.Forms.Button()
-        Me.Over_Arm = New System.Windows.Forms.OpenFileDialog()
+        Me.Open_Arm = New System.Windows.Forms.OpenFileDialog()
         Me.frame_Unit = New AWDS___CO_Terrain_Offense_Editor.CustomGroupBox()
         Me.text_Units = New System.Windows.Forms.Label()
         Me.text_Skills = New System.Windows.Forms.Label()
@@ -210,9 +210,9 @@ Partial Class form_Main
         Me.Pic_Terrain.Images.SetKeyName(18, "Silo2.gif")
         Me.Pic_Terrain.Images.SetKeyName(19, "Pipe1.gif")
         Me.Pic_Terrain.Images.SetKeyName(20, "Pipe2.gif")
-        'Over_Overlay
-        Me.Over_Overlay.FileName = "Over_Overlay"
-        Me.Over_Overlay.Filter = "overlay (.bin) | overlay_0000.bin"
+        'Open_Overlay
+        Me.Open_Overlay.FileName = "Over_Overlay"
+        Me.Open_Overlay.Filter = "overlay (.bin) | overlay_0000.bin"
         'menu_File
         Me.menu_File.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.menu_Arm, Me.menu_Overlay})
         Me.menu_File.Name = "menu_File"
@@ -280,9 +280,9 @@ Partial Class form_Main
         Me.button_Save.TabIndex = 201
         Me.button_Save.Text = "Save"
         Me.button_Save.UseVisualStyleBackColor = True
-        'Over_Arm
-        Me.Over_Arm.FileName = "Over_Arm"
-        Me.Over_Arm.Filter = "arm9 (.bin) | arm9.bin"
+        'Open_Arm
+        Me.Open_Arm.FileName = "Over_Arm"
+        Me.Open_Arm.Filter = "arm9 (.bin) | arm9.bin"
         'frame_Unit
         Me.frame_Unit.BorderColor = System.Drawing.Color.Black
         Me.frame_Unit.Controls.Add(Me.text_Units)

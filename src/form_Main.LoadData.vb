@@ -32,7 +32,7 @@ Partial Public Class form_Main
 
         ' File number 1 is also used by the tile reads below, so it must be closed before the file
         ' is opened again.
-        FileOpen(1, Over_Arm.FileName, OpenMode.Binary, OpenAccess.Read)
+        FileOpen(1, Open_Arm.FileName, OpenMode.Binary, OpenAccess.Read)
 
 #Region "Select Hammer"
 
@@ -150,14 +150,14 @@ Partial Public Class form_Main
 
             Case 1
 
-                ' Subtracts 33554432 (&H2000000) from the pointer to get an offset into Over_Arm.
+                ' Subtracts 33554432 (&H2000000) from the pointer to get an offset into Open_Arm.
                 Offset_Data = Offset_RAM - 33554432
                 ' box_Offset shows the offset before the unit row is added below.
                 box_Offset.Text = Hex(Offset_Data)
 
             Case 2
 
-                ' Subtracts Overlay_Region from the pointer to get an offset into Over_Overlay.
+                ' Subtracts Overlay_Region from the pointer to get an offset into Open_Overlay.
                 Offset_Data = Offset_RAM - Overlay_Region
                 box_Offset.Text = Hex(Offset_Data)
 
@@ -261,8 +261,8 @@ Partial Public Class form_Main
 
                 End If
 
-                ' Case 1 reads Over_Arm, the same file the pointer came from.
-                FileOpen(1, Over_Arm.FileName, OpenMode.Binary, OpenAccess.Read)
+                ' Case 1 reads Open_Arm, the same file the pointer came from.
+                FileOpen(1, Open_Arm.FileName, OpenMode.Binary, OpenAccess.Read)
 
 
 #Region "Normal Terrain"
@@ -350,7 +350,7 @@ Partial Public Class form_Main
 
             Case 2
 
-                ' Case 2 checks against Overlay_Size and reads Over_Overlay, using the same row
+                ' Case 2 checks against Overlay_Size and reads Open_Overlay, using the same row
                 ' layout as case 1.
                 If Offset_Data < 0 OrElse Offset_Data + 31 > Overlay_Size Then
 
@@ -397,7 +397,7 @@ Partial Public Class form_Main
 
                 End If
 
-                FileOpen(1, Over_Overlay.FileName, OpenMode.Binary, OpenAccess.Read)
+                FileOpen(1, Open_Overlay.FileName, OpenMode.Binary, OpenAccess.Read)
 
 
 #Region "Normal Terrain"

@@ -53,7 +53,7 @@ Partial Public Class form_Main
         menu_EU.Checked = False
         menu_JP.Checked = False
         ' US and JP both filter on overlay_0000.bin, while EU uses overlay_0005.bin.
-        Over_Overlay.Filter = "Bin File |overlay_0000.bin" 'Overlay name filter
+        Open_Overlay.Filter = "Bin File |overlay_0000.bin" 'Overlay name filter
         menu_Region.Text = Region_Selected(1)
     End Sub
 
@@ -61,7 +61,7 @@ Partial Public Class form_Main
         menu_US.Checked = False
         menu_EU.Checked = True  'EU tick
         menu_JP.Checked = False
-        Over_Overlay.Filter = "Bin File |overlay_0005.bin" 'Overlay name filter
+        Open_Overlay.Filter = "Bin File |overlay_0005.bin" 'Overlay name filter
         menu_Region.Text = Region_Selected(2)
     End Sub
 
@@ -69,7 +69,7 @@ Partial Public Class form_Main
         menu_US.Checked = False
         menu_EU.Checked = False
         menu_JP.Checked = True  'JP tick
-        Over_Overlay.Filter = "Bin File |overlay_0000.bin" 'Overlay name filter
+        Open_Overlay.Filter = "Bin File |overlay_0000.bin" 'Overlay name filter
         menu_Region.Text = Region_Selected(3)
     End Sub
 
@@ -82,7 +82,7 @@ Partial Public Class form_Main
     'Openen
     Private Sub menu_Arm_Click(sender As Object, e As EventArgs) Handles menu_Arm.Click
         ' Cancelling leaves every control disabled and File_Open unchanged.
-        If Over_Arm.ShowDialog() = DialogResult.Cancel Then Return
+        If Open_Arm.ShowDialog() = DialogResult.Cancel Then Return
         Try
             ' Set first, so the change handlers load data from now on instead of returning early.
             File_Open = 1
@@ -153,7 +153,7 @@ Partial Public Class form_Main
     End Sub
 
     Private Sub menu_Open_Click(sender As Object, e As EventArgs) Handles menu_Overlay.Click
-        If Over_Overlay.ShowDialog() = DialogResult.Cancel Then Return
+        If Open_Overlay.ShowDialog() = DialogResult.Cancel Then Return
         Try
             list_Convert.Enabled = True
             ' list_Convert starts at 0 from form load, so moving it to 1 raises its change handler

@@ -26,9 +26,9 @@ Partial Public Class form_Main
                 Case 9 : Offset_Data += 256
             End Select
         End If
-        ' The pointer slots are always written into the Over_Arm file, whichever source
+        ' The pointer slots are always written into the Open_Arm file, whichever source
         ' list_Convert selects.
-        FileOpen(1, Over_Arm.FileName, OpenMode.Binary, OpenAccess.Write)
+        FileOpen(1, Open_Arm.FileName, OpenMode.Binary, OpenAccess.Write)
         ' FilePut positions are 1-based, and Offset_RAM is an Integer, so each pointer occupies
         ' four bytes starting at CO_Offset plus the given amount. The COP, SCOP and Both slots sit
         ' 128 apart.
@@ -87,7 +87,7 @@ Partial Public Class form_Main
                     If Offset_Data < 0 OrElse Offset_Data + 31 > Arm_Size Then
                         MessageBox.Show(Only_Message, Save_Title, MessageBoxButtons.OK, MessageBoxIcon.Information) : Exit Sub
                     Else
-                        FileOpen(1, Over_Arm.FileName, OpenMode.Binary, OpenAccess.Write)
+                        FileOpen(1, Open_Arm.FileName, OpenMode.Binary, OpenAccess.Write)
                         ' Positions +1 through +32 are all written, so the whole block after
                         ' Offset_Data is replaced. The named terrains skip +1, +10, +22 and +24 to
                         ' +32, which take the unused values instead.
@@ -129,12 +129,12 @@ Partial Public Class form_Main
                         FileClose(1)
                     End If
                 Case 2 'Overlay
-                    ' Same layout as the ARM branch, but it writes into the Over_Overlay file and
+                    ' Same layout as the ARM branch, but it writes into the Open_Overlay file and
                     ' is bounded by Overlay_Size.
                     If Offset_Data < 0 OrElse Offset_Data + 31 > Overlay_Size Then
                         MessageBox.Show(Only_Message, Save_Title, MessageBoxButtons.OK, MessageBoxIcon.Information) : Exit Sub
                     Else
-                        FileOpen(1, Over_Overlay.FileName, OpenMode.Binary, OpenAccess.Write)
+                        FileOpen(1, Open_Overlay.FileName, OpenMode.Binary, OpenAccess.Write)
                         FilePut(1, tile_Plain, Offset_Data + 2)
                         FilePut(1, tile_River, Offset_Data + 3)
                         FilePut(1, tile_Mountain, Offset_Data + 4)

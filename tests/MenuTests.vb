@@ -22,7 +22,7 @@ Public Class MenuTests
         Assert.False(main.menu_US.Checked)
         Assert.False(main.menu_JP.Checked)
         Assert.Equal("Region (Europe)", main.menu_Region.Text)
-        Assert.Equal("Bin File |overlay_0005.bin", main.Over_Overlay.Filter)
+        Assert.Equal("Bin File |overlay_0005.bin", main.Open_Overlay.Filter)
     End Sub
 
     <Fact>
