@@ -79,7 +79,7 @@ Partial Public Class form_Main
         MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
-    'Openen
+    'Open
     Private Sub menu_Arm_Click(sender As Object, e As EventArgs) Handles menu_Arm.Click
         ' Cancelling leaves every control disabled and File_Open unchanged.
         If Open_Arm.ShowDialog() = DialogResult.Cancel Then Return
@@ -152,7 +152,7 @@ Partial Public Class form_Main
         End Try
     End Sub
 
-    Private Sub menu_Open_Click(sender As Object, e As EventArgs) Handles menu_Overlay.Click
+    Private Sub menu_Overlay_Click(sender As Object, e As EventArgs) Handles menu_Overlay.Click
         If Open_Overlay.ShowDialog() = DialogResult.Cancel Then Return
         Try
             list_Convert.Enabled = True

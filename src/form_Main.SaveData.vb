@@ -281,29 +281,29 @@ Partial Public Class form_Main
         End If
     End Sub
     Private Sub box_Offset_TextChanged(sender As Object, e As EventArgs) Handles box_Offset.TextChanged
-        ' Setting sendr.Text below raises this event again. The second pass finds nothing to
+        ' Setting box.Text below raises this event again. The second pass finds nothing to
         ' strip, so removeNumber stays 0 and the caret is left in place.
-        Dim sendr As TextBox = DirectCast(sender, TextBox)
-        Dim allowd As String = "0123456789ABCDEFabcdef"
-        Dim getText As String = sendr.Text
+        Dim box As TextBox = DirectCast(sender, TextBox)
+        Dim allowed As String = "0123456789ABCDEFabcdef"
+        Dim getText As String = box.Text
         Dim getCheck As String
-        Dim getstart As Integer = sendr.SelectionStart
+        Dim getstart As Integer = box.SelectionStart
         Dim removeNumber As Integer
-        For loopCount As Integer = 0 To sendr.Text.Length - 1
-            'Checks each character of source text against the "allowd" characters string.
+        For loopCount As Integer = 0 To box.Text.Length - 1
+            'Checks each character of source text against the "allowed" characters string.
             'if anything other than allowed characters is found, it is removed from getText
-            getCheck = sendr.Text.Substring(loopCount, 1)
+            getCheck = box.Text.Substring(loopCount, 1)
             ' Replace removes every copy of the bad character at once, so later loop passes may
             ' check characters that are already gone from getText.
-            If Not allowd.Contains(getCheck) Then
+            If Not allowed.Contains(getCheck) Then
                 getText = getText.Replace(getCheck, String.Empty)
                 ' removeNumber is only ever 0 or 1, so the caret moves back by at most one place,
                 ' however many characters were removed.
                 removeNumber = 1
             End If
         Next
-        sendr.Text = getText
-        sendr.Select(getstart - removeNumber, 0)
+        box.Text = getText
+        box.Select(getstart - removeNumber, 0)
     End Sub
 
     'Form overrides dispose to clean up the component list.
