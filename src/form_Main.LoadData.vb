@@ -34,7 +34,7 @@ Partial Public Class form_Main
         ' is opened again.
         FileOpen(1, Open_Arm.FileName, OpenMode.Binary, OpenAccess.Read)
 
-#Region "Select Hammer"
+#Region "Read Pointer"
 
 
 #Region "Power"
@@ -209,7 +209,7 @@ Partial Public Class form_Main
 
         Select Case list_Convert.SelectedItem.Value
 
-#Region "Overlay"
+#Region "ARM"
 
             Case 1
 
@@ -346,7 +346,7 @@ Partial Public Class form_Main
 
 #End Region
 
-#Region "RAM"
+#Region "Overlay"
 
             Case 2
 
