@@ -30,45 +30,45 @@ Partial Public Class form_Main
         ' list_Convert selects.
         FileOpen(1, Open_Arm.FileName, OpenMode.Binary, OpenAccess.Write)
         ' FilePut positions are 1-based, and Offset_RAM is an Integer, so each pointer occupies
-        ' four bytes starting at CO_Offset plus the given amount. The COP, SCOP and Both slots sit
-        ' 128 apart.
+        ' four bytes starting at CO_Offset plus the given amount. The Day to Day, CO Power and
+        ' CO Super / Tag slots sit 128 apart.
         If menu_Power.Checked = True Then
             Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
                 ' The value written is the RAM-side address Offset_RAM, not the file position
                 ' Offset_Data.
-                Case 1 : FilePut(1, Offset_RAM, CO_Offset + 205) '(COP)
-                Case 2 : FilePut(1, Offset_RAM, CO_Offset + 333) '(SCOP)
-                Case 3 : FilePut(1, Offset_RAM, CO_Offset + 461) '(Both)
+                Case 1 : FilePut(1, Offset_RAM, CO_Offset + 205) '(Day to Day)
+                Case 2 : FilePut(1, Offset_RAM, CO_Offset + 333) '(CO Power)
+                Case 3 : FilePut(1, Offset_RAM, CO_Offset + 461) '(CO Super / Tag)
             End Select
         End If
-        ' The skills for one power are 4 positions apart (Costs, Vision, Range, Fuel Use), which
-        ' matches the four-byte Integer pointer. The COP, SCOP and Both variants of one skill are
-        ' again 128 apart.
+        ' The skills for one power are 4 positions apart (None, Prairie Dog, Pathfinder, Prairie &
+        ' Path), which matches the four-byte Integer pointer. The three power states of one skill
+        ' are again 128 apart.
         If menu_Movement.Checked = True Then
             Select Case CType(drop_Skills.SelectedItem, ItemData.ValueDescriptionPair).Value
-                Case 1 'Costs
+                Case 1 'None
                     Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
-                        Case 1 : FilePut(1, Offset_RAM, CO_Offset + 229) '(COP)
-                        Case 2 : FilePut(1, Offset_RAM, CO_Offset + 357) '(SCOP)
-                        Case 3 : FilePut(1, Offset_RAM, CO_Offset + 485) '(Both)
+                        Case 1 : FilePut(1, Offset_RAM, CO_Offset + 229) '(Day to Day)
+                        Case 2 : FilePut(1, Offset_RAM, CO_Offset + 357) '(CO Power)
+                        Case 3 : FilePut(1, Offset_RAM, CO_Offset + 485) '(CO Super / Tag)
                     End Select
-                Case 2 'Vision
+                Case 2 'Prairie Dog
                     Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
-                        Case 1 : FilePut(1, Offset_RAM, CO_Offset + 233) '(COP)
-                        Case 2 : FilePut(1, Offset_RAM, CO_Offset + 361) '(SCOP)
-                        Case 3 : FilePut(1, Offset_RAM, CO_Offset + 489) '(Both)
+                        Case 1 : FilePut(1, Offset_RAM, CO_Offset + 233) '(Day to Day)
+                        Case 2 : FilePut(1, Offset_RAM, CO_Offset + 361) '(CO Power)
+                        Case 3 : FilePut(1, Offset_RAM, CO_Offset + 489) '(CO Super / Tag)
                     End Select
-                Case 3 'Range
+                Case 3 'Pathfinder
                     Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
-                        Case 1 : FilePut(1, Offset_RAM, CO_Offset + 237) '(COP)
-                        Case 2 : FilePut(1, Offset_RAM, CO_Offset + 365) '(SCOP)
-                        Case 3 : FilePut(1, Offset_RAM, CO_Offset + 493) '(Both)
+                        Case 1 : FilePut(1, Offset_RAM, CO_Offset + 237) '(Day to Day)
+                        Case 2 : FilePut(1, Offset_RAM, CO_Offset + 365) '(CO Power)
+                        Case 3 : FilePut(1, Offset_RAM, CO_Offset + 493) '(CO Super / Tag)
                     End Select
-                Case 4 'Fuel Use
+                Case 4 'Prairie & Path
                     Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
-                        Case 1 : FilePut(1, Offset_RAM, CO_Offset + 241) '(COP)
-                        Case 2 : FilePut(1, Offset_RAM, CO_Offset + 369) '(SCOP)
-                        Case 3 : FilePut(1, Offset_RAM, CO_Offset + 497) '(Both)
+                        Case 1 : FilePut(1, Offset_RAM, CO_Offset + 241) '(Day to Day)
+                        Case 2 : FilePut(1, Offset_RAM, CO_Offset + 369) '(CO Power)
+                        Case 3 : FilePut(1, Offset_RAM, CO_Offset + 497) '(CO Super / Tag)
                     End Select
             End Select
         End If
