@@ -1,5 +1,4 @@
 Option Infer Off
-Imports Microsoft.Win32
 ''' <summary>
 ''' Converts between a stored byte and the signed number it stands for, using one-byte two's
 ''' complement. Bytes 0 to 127 keep their value, and bytes 128 to 255 stand for the byte minus 256.
